@@ -39,12 +39,11 @@ Public Class Form1
         If radV1.Checked = True Then
             ' V1 writes <folder>\<name>.lua, replacing any file already there.
             File.WriteAllText(FolderBrowserDialog1.SelectedPath + "\" + txtFileName.Text + ".lua", ToSave)
-        ElseIf radV2.Checked = True Then
-            ' V2 writes into a subfolder named after the file, <folder>\<name>\<name>.lua. An
-            ' existing subfolder is reused.
+        ElseIf radV2.Checked = True Or radV2f.Checked = True Then
+            ' V2 and V2.1 write into a subfolder named after the file, <folder>\<name>\<name>.lua.
+            ' An existing subfolder is reused.
             My.Computer.FileSystem.CreateDirectory(FolderBrowserDialog1.SelectedPath + "\" + txtFileName.Text)
             File.WriteAllText(FolderBrowserDialog1.SelectedPath + "\" + txtFileName.Text + "\" + txtFileName.Text + ".lua", ToSave)
-        ElseIf radV2f.Checked = True Then
         End If
     End Sub
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
