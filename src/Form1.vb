@@ -57,10 +57,12 @@ Public Class Form1
         If cmbPerMType.Text = "Message Type" Then
             MessageBox.Show("Please Select a Message Type From the 'Message Type' Box", "ALERT")
             cmbPerMType.Focus()
+            Exit Sub
         End If
         If radVeh.Checked = True And cmbVeh.Text = "Vehicle" Then
             MessageBox.Show("Please Select a Vehicle Type From the 'Vehicle' Box", "ALERT")
             cmbVeh.Focus()
+            Exit Sub
         End If
         ' Indexes 0, 1 and 2 follow the item order "Personal Announce", "Personal Message" and
         ' "Page". At index -1, PerMsgType keeps the value from the previous click, and it is empty
@@ -89,10 +91,12 @@ Public Class Form1
         If cmbPerMType.Text = "Message Type" Then
             MessageBox.Show("Please Select a Message Type From the 'Message Type' Box", "ALERT")
             cmbPerMType.Focus()
+            Exit Sub
         End If
         If radChar.Checked = True And cmbChar.Text = "Character" Then
             MessageBox.Show("Please Select a Character Type From the 'Character' Box", "ALERT")
             cmbChar.Focus()
+            Exit Sub
         End If
         Select Case cmbPerMType.SelectedIndex
             Case 0
@@ -112,14 +116,17 @@ Public Class Form1
         If cmbPerMType.Text = "Message Type" Then
             MessageBox.Show("Please Select a Message Type From the 'Message Type' Box", "ALERT")
             cmbPerMType.Focus()
+            Exit Sub
         End If
         If radCharWep.Checked = True And cmbWeapon.Text = "Weapon" Then
             MessageBox.Show("Please Select a Weapon Type From the 'Weapon' Box", "ALERT")
             cmbWeapon.Focus()
+            Exit Sub
         End If
         If radCharWep.Checked = True And cmbChar.Text = "Character" Then
             MessageBox.Show("Please Select a Character Type From the 'Character' Box", "ALERT")
             cmbChar.Focus()
+            Exit Sub
         End If
         Select Case cmbPerMType.SelectedIndex
             Case 0
@@ -138,10 +145,12 @@ Public Class Form1
         If cmbPerMType.Text = "Message Type" Then
             MessageBox.Show("Please Select a Message Type From the 'Message Type' Box", "ALERT")
             cmbPerMType.Focus()
+            Exit Sub
         End If
         If radGiveWeapon.Checked = True And cmbWeapon.Text = "Weapon" Then
             MessageBox.Show("Please Select a Weapon Type From the 'Weapon' Box", "ALERT")
             cmbWeapon.Focus()
+            Exit Sub
         End If
         Select Case cmbPerMType.SelectedIndex
             Case 0
@@ -158,6 +167,7 @@ Public Class Form1
         If cmbPerMType.Text = "Message Type" Then
             MessageBox.Show("Please Select a Message Type From the 'Message Type' Box", "ALERT")
             cmbPerMType.Focus()
+            Exit Sub
         End If
         Select Case cmbPerMType.SelectedIndex
             Case 0
