@@ -228,23 +228,32 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ABoxLeftAtItsPlaceholderAlertsAndAddsNothing()
-        form.radVeh.Checked = True
-        AnswerNextDialog("OK")
-        form.btnAddTo.PerformClick()
-        Assert.True(form.cmbVeh.Focused)
-        form.cmbVeh.SelectedItem = "CnC_GDI_Mammoth_Tank"
-        form.cmbPerMType.SelectedIndex = -1
-        form.cmbPerMType.Text = "Message Type"
-        AnswerNextDialog("OK")
-        form.btnAddTo.PerformClick()
-        Assert.Equal({"ALERT", "ALERT"}, answered)
-        Assert.True(form.cmbPerMType.Focused)
-        form.cmbPerMType.SelectedIndex = 1
-        form.btnAddTo.PerformClick()
-        Dim saved = Save()
-        Assert.Equal(1, saved.Split({"if Message =="}, StringSplitOptions.None).Length - 1)
-        Assert.Contains(Block(VehicleLines), saved)
+    Public Sub EachAddButtonAlertsAtAPlaceholderAndAddsNothing()
+        ' Each button's boxes in the order its handler checks them, the Message Type box first.
+        Dim adds = {
+            (form.radVeh, form.btnAddTo, {form.cmbPerMType, form.cmbVeh}),
+            (form.radChar, form.btnAddTo2, {form.cmbPerMType, form.cmbChar}),
+            (form.radCharWep, form.btnAddTo3, {form.cmbPerMType, form.cmbWeapon, form.cmbChar}),
+            (form.radGiveWeapon, form.btnAddTo4, {form.cmbPerMType, form.cmbWeapon}),
+            (form.radRe, form.btnAddTo9, {form.cmbPerMType})}
+        Dim placeholders As New Dictionary(Of ComboBox, String) From {
+            {form.cmbPerMType, "Message Type"}, {form.cmbVeh, "Vehicle"}, {form.cmbChar, "Character"}, {form.cmbWeapon, "Weapon"}}
+        For Each add In adds
+            add.Item1.Checked = True
+            ' Leave one box at its placeholder and pick in all the others.
+            For Each unpicked In add.Item3
+                For Each box In add.Item3
+                    box.SelectedIndex = -1
+                    If box Is unpicked Then box.Text = placeholders(box) Else box.SelectedIndex = 1
+                Next
+                answered.Clear()
+                AnswerNextDialog("OK")
+                add.Item2.PerformClick()
+                Assert.Equal({"ALERT"}, answered)
+                Assert.True(unpicked.Focused)
+            Next
+        Next
+        Assert.DoesNotContain("if Message ==", Save())
     End Sub
 
     <Fact>
