@@ -11,6 +11,16 @@ Public Class Form1Tests
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     ' The titles of the dialogs that AnswerNextDialog answered, in order.
     Private ReadOnly answered As New List(Of String)
+    ' Each Step 2 choice with its Add To Code button and the Step 3 boxes that its handler checks,
+    ' in the order it checks them, and each box's placeholder.
+    Private ReadOnly choices As (RadioButton, Button, ComboBox())() = {
+        (form.radVeh, form.btnAddTo, {form.cmbVeh}),
+        (form.radChar, form.btnAddTo2, {form.cmbChar}),
+        (form.radCharWep, form.btnAddTo3, {form.cmbWeapon, form.cmbChar}),
+        (form.radGiveWeapon, form.btnAddTo4, {form.cmbWeapon}),
+        (form.radRe, form.btnAddTo9, New ComboBox() {})}
+    Private ReadOnly placeholders As New Dictionary(Of ComboBox, String) From {
+        {form.cmbPerMType, "Message Type"}, {form.cmbVeh, "Vehicle"}, {form.cmbChar, "Character"}, {form.cmbWeapon, "Weapon"}}
 
     Public Sub New()
         Directory.CreateDirectory(folder)
@@ -95,25 +105,18 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub EachStep2ChoiceShowsOnlyItsOwnBoxesAndButton()
-        Dim choices = {
-            (form.radVeh, form.btnAddTo, {form.cmbVeh}),
-            (form.radChar, form.btnAddTo2, {form.cmbChar}),
-            (form.radCharWep, form.btnAddTo3, {form.cmbChar, form.cmbWeapon}),
-            (form.radGiveWeapon, form.btnAddTo4, {form.cmbWeapon}),
-            (form.radRe, form.btnAddTo9, New ComboBox() {})}
-        Dim placeholders As New Dictionary(Of ComboBox, String) From {
-            {form.cmbVeh, "Vehicle"}, {form.cmbChar, "Character"}, {form.cmbWeapon, "Weapon"}}
+        Dim step3Boxes = {form.cmbVeh, form.cmbChar, form.cmbWeapon}
         ' Character and Weapon are shared: going from Give Character and Weapon to Give Character
         ' must keep the Character box.
         For Each choice In {choices(2), choices(1), choices(0), choices(2), choices(3), choices(4)}
-            For Each box In placeholders.Keys
+            For Each box In step3Boxes
                 box.Text = "picked"
             Next
             choice.Item1.Checked = True
             For Each other In choices
                 Assert.Equal(other.Item2 Is choice.Item2, other.Item2.Visible)
             Next
-            For Each box In placeholders.Keys
+            For Each box In step3Boxes
                 Dim own = choice.Item3.Contains(box)
                 Assert.Equal(own, box.Visible)
                 If own Then Assert.Equal(placeholders(box), box.Text)
@@ -229,20 +232,13 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub EachAddButtonAlertsAtAPlaceholderAndAddsNothing()
-        ' Each button's boxes in the order its handler checks them, the Message Type box first.
-        Dim adds = {
-            (form.radVeh, form.btnAddTo, {form.cmbPerMType, form.cmbVeh}),
-            (form.radChar, form.btnAddTo2, {form.cmbPerMType, form.cmbChar}),
-            (form.radCharWep, form.btnAddTo3, {form.cmbPerMType, form.cmbWeapon, form.cmbChar}),
-            (form.radGiveWeapon, form.btnAddTo4, {form.cmbPerMType, form.cmbWeapon}),
-            (form.radRe, form.btnAddTo9, {form.cmbPerMType})}
-        Dim placeholders As New Dictionary(Of ComboBox, String) From {
-            {form.cmbPerMType, "Message Type"}, {form.cmbVeh, "Vehicle"}, {form.cmbChar, "Character"}, {form.cmbWeapon, "Weapon"}}
-        For Each add In adds
+        For Each add In choices
             add.Item1.Checked = True
-            ' Leave one box at its placeholder and pick in all the others.
-            For Each unpicked In add.Item3
-                For Each box In add.Item3
+            ' Every handler checks the Message Type box first. Leave one box at its placeholder and
+            ' pick in all the others.
+            Dim checkedBoxes = {form.cmbPerMType}.Concat(add.Item3).ToArray()
+            For Each unpicked In checkedBoxes
+                For Each box In checkedBoxes
                     box.SelectedIndex = -1
                     If box Is unpicked Then box.Text = placeholders(box) Else box.SelectedIndex = 1
                 Next
