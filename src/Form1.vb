@@ -185,7 +185,7 @@ Public Class Form1
     ''' cmbWeapon is shared with radCharWep. Checking resets its text to "Weapon", the exact
     ''' placeholder btnAddTo4_Click tests for, so both strings must change together.
     ''' </summary>
-    Private Sub radGiveWeapon_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radGiveWeapon.CheckedChanged
+    Private Sub radGiveWeapon_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radGiveWeapon.CheckedChanged
         If radGiveWeapon.Checked = True Then
             cmbWeapon.Visible = True
             cmbWeapon.Enabled = True
@@ -201,7 +201,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub radVeh_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radVeh.CheckedChanged
+    Private Sub radVeh_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radVeh.CheckedChanged
         If radVeh.Checked = True Then
             cmbVeh.Visible = True
             cmbVeh.Enabled = True
@@ -221,7 +221,7 @@ Public Class Form1
     ''' cmbChar is shared with radCharWep. Its placeholder "Character" must match the checks in
     ''' btnAddTo2_Click and btnAddTo3_Click.
     ''' </summary>
-    Private Sub radChar_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radChar.CheckedChanged
+    Private Sub radChar_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radChar.CheckedChanged
         If radChar.Checked = True Then
             cmbChar.Visible = True
             cmbChar.Enabled = True
@@ -237,7 +237,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub radCharWep_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radCharWep.CheckedChanged
+    Private Sub radCharWep_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radCharWep.CheckedChanged
         If radCharWep.Checked = True Then
             cmbWeapon.Visible = True
             cmbWeapon.Enabled = True
